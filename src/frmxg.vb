@@ -2,7 +2,7 @@ Public Class frmxg
 
     Private Sub fh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fh.Click
         Me.Hide()
-        frmzck.Dispose()
+        frmzck.Show()
     End Sub
 
     Private Sub qd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qd.Click

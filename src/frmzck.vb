@@ -4,7 +4,7 @@ Public Class frmzck
         Dim filenames As String
     End Structure
     ''' <summary>
-    ''' Counts completed file picks; zero means both lists still hold their placeholder rows.
+    ''' Counts completed file picks and drops; zero means both lists still hold their placeholder rows.
     ''' </summary>
     Dim i As Integer = 0
     ''' <summary>
@@ -41,6 +41,32 @@ Public Class frmzck
     End Sub
 
     Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
+        Dim a() As String
+        Dim b() As String
+        a = OpenFileDialog1.SafeFileNames
+        b = OpenFileDialog1.FileNames
+        tjlb(a, b)
+    End Sub
+
+    Private Sub ListBox1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListBox1.DragEnter, ListBox2.DragEnter
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+            e.Effect = DragDropEffects.Copy
+        End If
+    End Sub
+
+    Private Sub ListBox1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListBox1.DragDrop, ListBox2.DragDrop
+        Dim b() As String = e.Data.GetData(DataFormats.FileDrop)
+        Dim a(b.Length - 1) As String
+        For n As Integer = 0 To b.Length - 1
+            a(n) = System.IO.Path.GetFileName(b(n))
+        Next
+        tjlb(a, b)
+    End Sub
+
+    ''' <summary>
+    ''' 把文件加入列表：a 为文件名，b 为完整路径；选取和拖放都由此加入。
+    ''' </summary>
+    Private Sub tjlb(ByVal a() As String, ByVal b() As String)
         ' The first pick clears the placeholder rows so they are not taken for files.
         If i = 0 Then
             ListBox1.Items.Clear()
@@ -48,10 +74,6 @@ Public Class frmzck
         End If
         Dim x As String
         Dim y As String
-        Dim a() As String
-        Dim b() As String
-        a = OpenFileDialog1.SafeFileNames
-        b = OpenFileDialog1.FileNames
 
         ' ListBox1 holds bare names and warns on a repeated name; ListBox2 holds full paths and
         ' skips a repeated path silently.

@@ -1,0 +1,3 @@
+Public Class frmsm
+
+End Class
