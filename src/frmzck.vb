@@ -76,7 +76,7 @@ Public Class frmzck
         Dim y As String
 
         ' ListBox1 holds bare names and warns on a repeated name; ListBox2 holds full paths and
-        ' skips a repeated path silently.
+        ' takes a path only when its name was just added to the same row of ListBox1.
         For Each x In a
             If ListBox1.Items.Contains(x) = True Then
                 MsgBox("已有文件" & x & "在列表中！")
@@ -85,7 +85,7 @@ Public Class frmzck
             End If
         Next
         For Each y In b
-            If Not ListBox2.Items.Contains(y) = True Then
+            If Not ListBox2.Items.Contains(y) = True And ListBox1.Items.IndexOf(System.IO.Path.GetFileName(y)) = ListBox2.Items.Count Then
                 ListBox2.Items.Add(y)
             End If
         Next
@@ -102,20 +102,21 @@ Public Class frmzck
         End If
     End Sub
 
-    Private Sub ListBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseDown
+    Private Sub ListBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseDown, ListBox2.MouseDown
         If e.Button = MouseButtons.Right Then
             Dim point As New Point(e.X, e.Y)
             Dim ide As Integer
-            ide = ListBox1.IndexFromPoint(point.X, point.Y) ' 捕获鼠标点击的分行索引。符合要求返回行索引到 ide 中，
+            ide = CType(sender, ListBox).IndexFromPoint(point.X, point.Y) ' 捕获鼠标点击的分行索引。符合要求返回行索引到 ide 中，
             If ide <> -1 Then ' 如果 ide 不等于 -1，显示快捷菜单
-                ' Selects the row under the right-click so the remove item acts on it.
+                ' Selects the row under the right-click in ListBox1, whose selection the remove
+                ' item acts on; row n is the same file in both lists.
                 ListBox1.SelectedIndex = ide
-                ListBox1.ContextMenuStrip = ContextMenuStrip1 ' 给 ListBox 附加一个快捷菜单
+                CType(sender, ListBox).ContextMenuStrip = ContextMenuStrip1 ' 给 ListBox 附加一个快捷菜单
             Else ' 否则就不放置快捷菜单
-                ListBox1.ContextMenuStrip = Nothing
+                CType(sender, ListBox).ContextMenuStrip = Nothing
             End If
         Else
-            ListBox1.ContextMenuStrip = Nothing
+            CType(sender, ListBox).ContextMenuStrip = Nothing
         End If
     End Sub
 

@@ -23,6 +23,12 @@ Public Class Zck
         Assert.Equal({"已有文件a.txt在列表中！"}, Xq(lj, "a.txt"))
         Assert.Equal(2, Ck.frmzck.ListBox1.Items.Count)
         Assert.Equal(2, Ck.frmzck.ListBox2.Items.Count)
+
+        ' 别的文件夹中的同名文件：提示，且路径也不加入，两个列表逐行对应。
+        Directory.CreateDirectory(Path.Combine(lj, "c"))
+        File.WriteAllText(Path.Combine(lj, "c", "a.txt"), "")
+        Assert.Equal({"已有文件a.txt在列表中！"}, Xq(lj, Path.Combine("c", "a.txt")))
+        Assert.Equal({Path.Combine(lj, "a.txt"), Path.Combine(lj, "b.txt")}, Xm(Ck.frmzck.ListBox2))
     End Sub
 
     <Fact>
@@ -61,6 +67,14 @@ Public Class Zck
         Ck.frmzck.TSMItemyc.PerformClick()
         Assert.Equal({"a.txt", "c.txt"}, Xm(lb))
         Assert.Equal({Path.Combine(lj, "a.txt"), Path.Combine(lj, "c.txt")}, Xm(Ck.frmzck.ListBox2))
+
+        ' 显示完整路径时在路径列表中右键，移除的是该行。
+        Ck.frmzck.xslj.PerformClick()
+        hw = Ck.frmzck.ListBox2.GetItemRectangle(0)
+        fs.Invoke(Ck.frmzck.ListBox2, {New MouseEventArgs(MouseButtons.Right, 1, hw.X + 2, hw.Y + 2, 0)})
+        Ck.frmzck.TSMItemyc.PerformClick()
+        Assert.Equal({"c.txt"}, Xm(lb))
+        Assert.Equal({Path.Combine(lj, "c.txt")}, Xm(Ck.frmzck.ListBox2))
     End Sub
 
     <Fact>
