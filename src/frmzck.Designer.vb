@@ -31,7 +31,7 @@ Partial Class frmzck
         Me.TSMItemyc = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.TSMItemsm = New System.Windows.Forms.ToolStripMenuItem
-        Me.TSMItemaout = New System.Windows.Forms.ToolStripMenuItem
+        Me.TSMItemabout = New System.Windows.Forms.ToolStripMenuItem
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
         Me.ListBox2 = New System.Windows.Forms.ListBox
         Me.xslj = New System.Windows.Forms.Button
@@ -124,7 +124,7 @@ Partial Class frmzck
         'MenuStrip1
         '
         Me.MenuStrip1.BackColor = System.Drawing.Color.Gray
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TSMItemsm, Me.TSMItemaout})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TSMItemsm, Me.TSMItemabout})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(507, 27)
@@ -139,13 +139,13 @@ Partial Class frmzck
         Me.TSMItemsm.Size = New System.Drawing.Size(49, 23)
         Me.TSMItemsm.Text = "说明"
         '
-        'TSMItemaout
+        'TSMItemabout
         '
-        Me.TSMItemaout.BackColor = System.Drawing.Color.Gray
-        Me.TSMItemaout.Font = New System.Drawing.Font("微软雅黑", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.TSMItemaout.Name = "TSMItemaout"
-        Me.TSMItemaout.Size = New System.Drawing.Size(49, 23)
-        Me.TSMItemaout.Text = "关于"
+        Me.TSMItemabout.BackColor = System.Drawing.Color.Gray
+        Me.TSMItemabout.Font = New System.Drawing.Font("微软雅黑", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.TSMItemabout.Name = "TSMItemabout"
+        Me.TSMItemabout.Size = New System.Drawing.Size(49, 23)
+        Me.TSMItemabout.Text = "关于"
         '
         'OpenFileDialog1
         '
@@ -216,7 +216,7 @@ Partial Class frmzck
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents TSMItemsm As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TSMItemaout As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMItemabout As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents TSMItemyc As System.Windows.Forms.ToolStripMenuItem

@@ -30,7 +30,7 @@ Public Class frmzck
         End If
     End Sub
 
-    Private Sub TSMItemaout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMItemaout.Click
+    Private Sub TSMItemabout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMItemabout.Click
         frmabout.Show()
         frmabout.TopMost = True
     End Sub

@@ -100,7 +100,7 @@ Public Class Zck
         Xin()
         Ck.frmzck.TSMItemsm.PerformClick()
         Assert.True(Ck.frmsm.Visible)
-        Ck.frmzck.TSMItemaout.PerformClick()
+        Ck.frmzck.TSMItemabout.PerformClick()
         Assert.True(Ck.frmabout.Visible)
         Assert.Contains(GetType(批量改文件名.frmabout).Assembly.GetName().Version.ToString(), Ck.frmabout.bb.Text)
     End Sub
