@@ -24,7 +24,7 @@ Public Class frmtj
                 ' Stripping the bare name from the full path leaves the folder with its trailing
                 ' separator, e.g. "C:\a\b.txt" (10) - "b.txt" (5) = "C:\a\".
                 strNewfirstfilename = Microsoft.VisualBasic.Left(aryOldName(i), Microsoft.VisualBasic.Len(aryOldName(i)) - Microsoft.VisualBasic.Len(aryNewName(i)))
-                strNewfilename = strNewfirstfilename & xgzd.Text.ToString & aryNewName(i)
+                strNewfilename = strNewfirstfilename & xgzd.Text & aryNewName(i)
                 ' A failed rename raises an error and ends the click: files already renamed stay
                 ' renamed, and the lists are not cleared.
                 Microsoft.VisualBasic.Rename(aryOldName(i), strNewfilename)
@@ -46,8 +46,8 @@ Public Class frmtj
                 strXh = Microsoft.VisualBasic.Right(aryNewName(i), Microsoft.VisualBasic.Len(aryNewName(i)) - Microsoft.VisualBasic.Len(strFilename))
                 ' Only matches where the front and back text sit directly next to each other, and
                 ' every such match gets the text inserted.
-                strNewfilename = strNewfirstfilename & Replace(strFilename, qzd.Text.ToString & hzd.Text.ToString, _
-                                                               qzd.Text.ToString & xgzd.Text & hzd.Text.ToString) & strXh
+                strNewfilename = strNewfirstfilename & Replace(strFilename, qzd.Text & hzd.Text, _
+                                                               qzd.Text & xgzd.Text & hzd.Text) & strXh
                 Microsoft.VisualBasic.Rename(aryOldName(i), strNewfilename)
             Next
         Else

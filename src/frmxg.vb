@@ -35,7 +35,7 @@ Public Class frmxg
                 ' minus "b.txt" leaves "C:\a\".
                 n = Microsoft.VisualBasic.Left(CB2(x), Len(CB2(x)) - Len(CB1(x))) '取得文件所在路径
                 c = System.IO.Path.GetFileNameWithoutExtension(CB1(x))
-                d = Me.thzd.Text.ToString '将替换的字段
+                d = Me.thzd.Text '将替换的字段
                 a = n + c + "." + d
                 Rename(CB2(x), a)
             Next x
@@ -57,7 +57,7 @@ Public Class frmxg
                 c = System.IO.Path.GetFileNameWithoutExtension(CB2(x))
                 Dim b As Boolean
                 ' InStr gives 0 when the text is absent, which converts to False.
-                b = InStr(c, xgzd.Text.ToString)
+                b = InStr(c, xgzd.Text)
                 If b = False Then
                     Dim Doyou1 As String
                     Doyou1 = MsgBox("有文件未找到要修改的字段，是否继续？", MsgBoxStyle.Question + MsgBoxStyle.OkCancel, "提示")
@@ -74,7 +74,7 @@ Public Class frmxg
                 n = Microsoft.VisualBasic.Left(CB2(x), Len(CB2(x)) - Len(CB1(x))) '取得文件所在路径
                 c = System.IO.Path.GetFileNameWithoutExtension(CB1(x)) '取得不带扩展名文件名
                 d = Microsoft.VisualBasic.Right(CB1(x), Len(CB1(x)) - Len(c)) '获得扩展名
-                a = n + Replace(c, xgzd.Text.ToString, thzd.Text.ToString) + d
+                a = n + Replace(c, xgzd.Text, thzd.Text) + d
                 Rename(CB2(x), a)
             Next x
         Else
