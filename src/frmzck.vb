@@ -104,9 +104,8 @@ Public Class frmzck
 
     Private Sub ListBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseDown, ListBox2.MouseDown
         If e.Button = MouseButtons.Right Then
-            Dim point As New Point(e.X, e.Y)
             Dim ide As Integer
-            ide = CType(sender, ListBox).IndexFromPoint(point.X, point.Y) ' 捕获鼠标点击的分行索引。符合要求返回行索引到 ide 中，
+            ide = CType(sender, ListBox).IndexFromPoint(e.X, e.Y) ' 捕获鼠标点击的分行索引。符合要求返回行索引到 ide 中，
             If ide <> -1 Then ' 如果 ide 不等于 -1，显示快捷菜单
                 ' Selects the row under the right-click in ListBox1, whose selection the remove
                 ' item acts on; row n is the same file in both lists.
