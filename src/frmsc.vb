@@ -6,7 +6,7 @@ Public Class frmsc
 
     '确定
     Private Sub qd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qd.Click
-        Dim strXh, strNewfirstfilename, strFilename, strNewfilename As String
+        Dim strKzm, strNewfirstfilename, strFilename, strNewfilename As String
         Dim i, intCount As Integer
         ' ListBox1 的文件名与 ListBox2 的完整路径按序号一一对应。
         intCount = frmzck.ListBox1.Items.Count
@@ -19,9 +19,9 @@ Public Class frmsc
         For i = 0 To intCount - 1
             strNewfirstfilename = Microsoft.VisualBasic.Left(aryOldName(i), Microsoft.VisualBasic.Len(aryOldName(i)) - Microsoft.VisualBasic.Len(aryNewName(i)))
             strFilename = System.IO.Path.GetFileNameWithoutExtension(aryNewName(i))
-            strXh = Microsoft.VisualBasic.Right(aryNewName(i), Microsoft.VisualBasic.Len(aryNewName(i)) - Microsoft.VisualBasic.Len(strFilename))
+            strKzm = Microsoft.VisualBasic.Right(aryNewName(i), Microsoft.VisualBasic.Len(aryNewName(i)) - Microsoft.VisualBasic.Len(strFilename))
             ' 只删去不带扩展名的文件名中的字段，路径和扩展名不变。
-            strNewfilename = strNewfirstfilename & Replace(strFilename, sczd.Text, "") & strXh
+            strNewfilename = strNewfirstfilename & Replace(strFilename, sczd.Text, "") & strKzm
             Microsoft.VisualBasic.Rename(aryOldName(i), strNewfilename)
         Next
 

@@ -6,7 +6,7 @@ Public Class frmtj
 
     '确定
     Private Sub qd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qd.Click
-        Dim strXh, strNewfirstfilename, strFilename, strNewfilename As String
+        Dim strKzm, strNewfirstfilename, strFilename, strNewfilename As String
         Dim i, intCount As Integer
         ' ListBox1 holds bare file names and ListBox2 the full paths, paired by index; both lists
         ' must have the same order and length.
@@ -35,19 +35,19 @@ Public Class frmtj
                 strFilename = System.IO.Path.GetFileNameWithoutExtension(aryNewName(i))
                 ' This keeps the extension with its dot, e.g. "b.txt" gives "b" and ".txt", so the
                 ' result is "bX.txt".
-                strXh = Microsoft.VisualBasic.Right(aryNewName(i), Microsoft.VisualBasic.Len(aryNewName(i)) - Microsoft.VisualBasic.Len(strFilename))
-                strNewfilename = strNewfirstfilename & strFilename & xgzd.Text & strXh
+                strKzm = Microsoft.VisualBasic.Right(aryNewName(i), Microsoft.VisualBasic.Len(aryNewName(i)) - Microsoft.VisualBasic.Len(strFilename))
+                strNewfilename = strNewfirstfilename & strFilename & xgzd.Text & strKzm
                 Microsoft.VisualBasic.Rename(aryOldName(i), strNewfilename)
             Next
         ElseIf zj.Checked = True Then
             For i = 0 To intCount - 1
                 strNewfirstfilename = Microsoft.VisualBasic.Left(aryOldName(i), Microsoft.VisualBasic.Len(aryOldName(i)) - Microsoft.VisualBasic.Len(aryNewName(i)))
                 strFilename = System.IO.Path.GetFileNameWithoutExtension(aryNewName(i))
-                strXh = Microsoft.VisualBasic.Right(aryNewName(i), Microsoft.VisualBasic.Len(aryNewName(i)) - Microsoft.VisualBasic.Len(strFilename))
+                strKzm = Microsoft.VisualBasic.Right(aryNewName(i), Microsoft.VisualBasic.Len(aryNewName(i)) - Microsoft.VisualBasic.Len(strFilename))
                 ' Only matches where the front and back text sit directly next to each other, and
                 ' every such match gets the text inserted.
                 strNewfilename = strNewfirstfilename & Replace(strFilename, qzd.Text & hzd.Text, _
-                                                               qzd.Text & xgzd.Text & hzd.Text) & strXh
+                                                               qzd.Text & xgzd.Text & hzd.Text) & strKzm
                 Microsoft.VisualBasic.Rename(aryOldName(i), strNewfilename)
             Next
         Else
